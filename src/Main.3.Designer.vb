@@ -1,0 +1,56 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mtbIPDSPEth1New As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents lbIPSetEth1 As System.Windows.Forms.Label
+    Friend WithEvents BWSetEth As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lbNexiaInfo2 As System.Windows.Forms.Label
+    Friend WithEvents lbNexiaInfo1 As System.Windows.Forms.Label
+    Friend WithEvents lbNexiaSystem As System.Windows.Forms.Label
+    Public WithEvents cbNexiaSystem As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDSP As System.Windows.Forms.Label
+    Public WithEvents cbBiampDSP As System.Windows.Forms.ComboBox
+    Friend WithEvents btnGetSettings As System.Windows.Forms.Button
+    Friend WithEvents btnIdentify As System.Windows.Forms.Button
+    Friend WithEvents gbFader1 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbButton1 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbLED1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents pbLogo1 As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tcQUALALIO As System.Windows.Forms.TabControl
+    Friend WithEvents ARVIGOnano As System.Windows.Forms.TabPage
+    Friend WithEvents NetworkSetup As System.Windows.Forms.TabPage
+    Friend WithEvents ARVIGOmoto3 As System.Windows.Forms.TabPage
+    Friend WithEvents gbFader As System.Windows.Forms.GroupBox
+    Friend WithEvents pF1c As System.Windows.Forms.Panel
+    Friend WithEvents rbF1c_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbF1c_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents cbDualFader As System.Windows.Forms.CheckBox
+    Friend WithEvents pF8c As System.Windows.Forms.Panel
+    Friend WithEvents rbF8c_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbF8c_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pF7c As System.Windows.Forms.Panel
+    Friend WithEvents rbF7c_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbF7c_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pF6c As System.Windows.Forms.Panel
+    Friend WithEvents rbF6c_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbF6c_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pF5c As System.Windows.Forms.Panel
+    Friend WithEvents rbF5c_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbF5c_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pF4c As System.Windows.Forms.Panel
+    Friend WithEvents rbF4c_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbF4c_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pF3c As System.Windows.Forms.Panel
+    Friend WithEvents rbF3c_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbF3c_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pF2c As System.Windows.Forms.Panel
+    Friend WithEvents rbF2c_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbF2c_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents lbF1 As System.Windows.Forms.Label
+End Class
