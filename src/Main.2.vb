@@ -13,12 +13,12 @@ Partial Public Class Main
     Private Sub BWSetEth_DoWork(sender As Object, e As DoWorkEventArgs) Handles BWSetEth.DoWork
         If Multinetwork = True Then
             ' In multi-adapter mode IP is used as it stands and is not read from the host.
-            IPArvigoArray = IPArvigo.Split(CType(".", Char))
+            IPQualalioArray = IPQualalio.Split(CType(".", Char))
             IPArray = IP.Split(CType(".", Char))
 
-            If IPArray(0) = IPArvigoArray(0) Then
-                If IPArray(1) = IPArvigoArray(1) Then
-                    If IPArray(2) = IPArvigoArray(2) Then
+            If IPArray(0) = IPQualalioArray(0) Then
+                If IPArray(1) = IPQualalioArray(1) Then
+                    If IPArray(2) = IPQualalioArray(2) Then
                         WrongAdapater = False
                         ' The new DSP address is sent only when the device is in range.
                         xPico.setnewDSPIP()
@@ -44,12 +44,12 @@ Partial Public Class Main
                 End If
             Next
 
-            IPArvigoArray = IPArvigo.Split(CType(".", Char))
+            IPQualalioArray = IPQualalio.Split(CType(".", Char))
             IPArray = IP.Split(CType(".", Char))
 
-            If IPArray(0) = IPArvigoArray(0) Then
-                If IPArray(1) = IPArvigoArray(1) Then
-                    If IPArray(2) = IPArvigoArray(2) Then
+            If IPArray(0) = IPQualalioArray(0) Then
+                If IPArray(1) = IPQualalioArray(1) Then
+                    If IPArray(2) = IPQualalioArray(2) Then
                         WrongAdapater = False
                         xPico.setnewDSPIP()
                     Else
@@ -73,7 +73,7 @@ Partial Public Class Main
             End If
         End If
 
-        AppendButtons(btnSearchARVIGO, True)
+        AppendButtons(btnSearchQUALALIO, True)
         AppendButtons(btnGetEth1, True)
         AppendButtons(btnSetEth1new, True)
     End Sub
@@ -92,11 +92,38 @@ Partial Public Class Main
         tnSocket.Disconnect(True)
         tnSocket.Close()
 
-        If ARVIGOConnected = True Then
-            ActivateARVIGOButton()
+        If QUALALIOConnected = True Then
+            ActivateQUALALIOButton()
         Else
             btnConnect.Enabled = True
         End If
+    End Sub
+
+    Private Sub BWGetEth_DoWork(sender As Object, e As DoWorkEventArgs) Handles BWGetEth.DoWork
+        xPico.getDSPIP(Me)
+    End Sub
+
+    Private Sub BWGetEth_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BWGetEth.RunWorkerCompleted
+        TimerSetGetDSP.Enabled = False
+        pbProgressBar.Value = 0
+        time = 0
+
+        btnSearchQUALALIO.Enabled = True
+        btnGetEth1.Enabled = True
+        btnSetEth1new.Enabled = True
+        If QUALALIOConnected = True Then
+            ActivateQUALALIOButton()
+        Else
+            btnConnect.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Moves the progress bar while BWGetEth or BWSetEth runs; their end resets it.
+    ''' </summary>
+    Private Sub TimerSetGetDSP_Tick(sender As Object, e As EventArgs) Handles TimerSetGetDSP.Tick
+        time += 1
+        pbProgressBar.Value = Math.Min(time, pbProgressBar.Maximum)
     End Sub
 #End Region
 
@@ -107,6 +134,14 @@ Partial Public Class Main
     ''' </summary>
     Private Sub mtbPortEth1_KeyUp(sender As Object, e As KeyEventArgs) Handles mtbPortEth1.KeyUp
         Eth1Port = mtbPortEth1.Text
+    End Sub
+
+    Private Sub mtbIPxPicoNew_KeyUp(sender As Object, e As KeyEventArgs) Handles mtbIPxPicoNew.KeyUp
+        IPXPico = mtbIPxPicoNew.Text
+    End Sub
+
+    Private Sub mtbIPDSPEth1New_KeyUp(sender As Object, e As KeyEventArgs) Handles mtbIPDSPEth1New.KeyUp
+        IPDSPEth1 = mtbIPDSPEth1New.Text
     End Sub
 
     ''' <summary>
@@ -173,6 +208,30 @@ Partial Public Class Main
 #End Region
 
 #Region "Selector boxes"
+    Private Sub lbQUALALIO_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbQUALALIO.SelectedIndexChanged
+        ' WaitForPackets selects the empty entry before it removes it.
+        If CStr(lbQUALALIO.SelectedItem) = "" Then
+            Exit Sub
+        End If
+        ' An entry starts with the address, padded with spaces.
+        IPQualalio = Split(CStr(lbQUALALIO.SelectedItem), " ")(0)
+        btnConnect.Enabled = True
+        btnSetxPicoIP.Enabled = True
+        btnGetEth1.Enabled = True
+        btnSetEth1new.Enabled = True
+    End Sub
+
+    Private Sub lbNetworkAdapter_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbNetworkAdapter.SelectedIndexChanged
+        IP = CStr(lbNetworkAdapter.SelectedItem)
+    End Sub
+
+    Private Sub cbProtocolEth1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbProtocolEth1.SelectedIndexChanged
+        If cbProtocolEth1.SelectedIndex = 0 Then
+            Eth1Protocol = "C5"
+        Else
+            Eth1Protocol = "CC"
+        End If
+    End Sub
     Private Sub cbFBLBlockEdited(sender As Object, e As EventArgs) Handles cbFaderBlock.SelectedValueChanged, cbFaderBlock.SelectedIndexChanged, cbButtonBlock.SelectedValueChanged, cbButtonBlock.SelectedIndexChanged, cbLEDBlock.SelectedValueChanged, cbLEDBlock.SelectedIndexChanged
         Dim action As String = sender.Name.ToString
         Dim value As String = sender.SelectedIndex.ToString
@@ -301,6 +360,50 @@ Partial Public Class Main
 #End Region
 
 #Region "Button controls"
+    Private Sub btnSearchQUALALIO_Click(sender As Object, e As EventArgs) Handles btnSearchQUALALIO.Click
+        SearchQUALALIO()
+    End Sub
+
+    Private Sub btnSetxPicoIP_Click(sender As Object, e As EventArgs) Handles btnSetxPicoIP.Click
+        If IsValidIPAddress(mtbIPxPicoNew.Text) Then
+            SendNewxPicoIP()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' SendNewxPicoIP starts this timer when it begins; it runs once and stops.
+    ''' </summary>
+    Private Sub TimerXPico_Tick(sender As Object, e As EventArgs) Handles TimerXPico.Tick
+        TimerXPico.Stop()
+    End Sub
+
+    Private Sub btnGetEth1_Click(sender As Object, e As EventArgs) Handles btnGetEth1.Click
+        WhichEthernet = 1
+        DeactivateDSPButtons()
+        BWGetEth.RunWorkerAsync()
+    End Sub
+
+    Private Sub btnSetEth1new_Click(sender As Object, e As EventArgs) Handles btnSetEth1new.Click
+        If IsValidIPAddress(mtbIPDSPEth1New.Text) Then
+            IPDSPEth1 = IPmodify(mtbIPDSPEth1New.Text)
+            WhichEthernet = 1
+            DeactivateDSPButtons()
+            BWSetEth.RunWorkerAsync()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Turns off what must wait for a DSP address run and starts its progress bar; the run's end
+    ''' gives the buttons back.
+    ''' </summary>
+    Private Sub DeactivateDSPButtons()
+        DeactivateQUALALIOButton()
+        btnSearchQUALALIO.Enabled = False
+        btnGetEth1.Enabled = False
+        btnSetEth1new.Enabled = False
+        TimerSetGetDSP.Start()
+    End Sub
+
     Private Sub btnGetFWVersion_Click(sender As Object, e As EventArgs) Handles btnGetFWVersion.Click
         WhoSent = sender.Name.ToString
         SendToServer(GetFW)
@@ -565,7 +668,7 @@ Partial Public Class Main
         If Valid Then
             ' The buttons are deactivated for the send and reactivated only after the last
             ' command.
-            DeactivateARVIGOButton()
+            DeactivateQUALALIOButton()
 
             If cbDualFader.Checked Then
                 AmountFader = 16
@@ -573,7 +676,7 @@ Partial Public Class Main
                 AmountFader = 8
             End If
 
-            SendToServer(ARVIGONrCmd & ARVIGONr)
+            SendToServer(QUALALIONrCmd & QUALALIONr)
             System.Threading.Thread.Sleep(50)
             SendToServer(FaderbankCmd & FaderbankMode)
             System.Threading.Thread.Sleep(50)
@@ -622,7 +725,7 @@ Partial Public Class Main
                 System.Threading.Thread.Sleep(50)
             End If
 
-            ActivateARVIGOButton()
+            ActivateQUALALIOButton()
         Else
             MsgBox("Configuration values not valid! Empty or not fully filled out fields are not allowed.", MsgBoxStyle.Critical, "Values not valid!")
         End If

@@ -335,7 +335,7 @@ Partial Public Class Main
         Alltogether = False
         WhoSent = "GetColor"
         SendToServer(GetColor)
-        ActivateARVIGOButton()
+        ActivateQUALALIOButton()
 
     End Sub
 

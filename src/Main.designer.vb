@@ -10,8 +10,8 @@ Partial Class Main
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Main))
         Me.gbFindEthernet = New System.Windows.Forms.GroupBox()
         Me.btnConnect = New System.Windows.Forms.Button()
-        Me.btnSearchARVIGO = New System.Windows.Forms.Button()
-        Me.lbARVIGO = New System.Windows.Forms.ListBox()
+        Me.btnSearchQUALALIO = New System.Windows.Forms.Button()
+        Me.lbQUALALIO = New System.Windows.Forms.ListBox()
         Me.gbNetworkAdapter = New System.Windows.Forms.GroupBox()
         Me.btnRefreshNetwork = New System.Windows.Forms.Button()
         Me.lbNetworkAdapter = New System.Windows.Forms.ListBox()
@@ -93,7 +93,7 @@ Partial Class Main
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CheckForSWUpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.tcARVIGO = New System.Windows.Forms.TabControl()
+        Me.tcQUALALIO = New System.Windows.Forms.TabControl()
         Me.ARVIGOmoto3 = New System.Windows.Forms.TabPage()
         Me.gbdbtolevel = New System.Windows.Forms.GroupBox()
         Me.mtbCalc = New System.Windows.Forms.MaskedTextBox()
@@ -269,7 +269,7 @@ Partial Class Main
         Me.GroupBox1.SuspendLayout()
         CType(Me.pbLogo1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
-        Me.tcARVIGO.SuspendLayout()
+        Me.tcQUALALIO.SuspendLayout()
         Me.ARVIGOmoto3.SuspendLayout()
         Me.gbdbtolevel.SuspendLayout()
         Me.gbFWVersion.SuspendLayout()
@@ -299,8 +299,8 @@ Partial Class Main
         'gbFindEthernet
         '
         Me.gbFindEthernet.Controls.Add(Me.btnConnect)
-        Me.gbFindEthernet.Controls.Add(Me.btnSearchARVIGO)
-        Me.gbFindEthernet.Controls.Add(Me.lbARVIGO)
+        Me.gbFindEthernet.Controls.Add(Me.btnSearchQUALALIO)
+        Me.gbFindEthernet.Controls.Add(Me.lbQUALALIO)
         Me.gbFindEthernet.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbFindEthernet.Location = New System.Drawing.Point(12, 35)
         Me.gbFindEthernet.Name = "gbFindEthernet"
@@ -320,26 +320,26 @@ Partial Class Main
         Me.btnConnect.Text = "Connect"
         Me.btnConnect.UseVisualStyleBackColor = True
         '
-        'btnSearchARVIGO
+        'btnSearchQUALALIO
         '
-        Me.btnSearchARVIGO.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnSearchARVIGO.Location = New System.Drawing.Point(343, 19)
-        Me.btnSearchARVIGO.Name = "btnSearchARVIGO"
-        Me.btnSearchARVIGO.Size = New System.Drawing.Size(75, 23)
-        Me.btnSearchARVIGO.TabIndex = 1
-        Me.btnSearchARVIGO.Text = "Search"
-        Me.btnSearchARVIGO.UseVisualStyleBackColor = True
+        Me.btnSearchQUALALIO.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSearchQUALALIO.Location = New System.Drawing.Point(343, 19)
+        Me.btnSearchQUALALIO.Name = "btnSearchQUALALIO"
+        Me.btnSearchQUALALIO.Size = New System.Drawing.Size(75, 23)
+        Me.btnSearchQUALALIO.TabIndex = 1
+        Me.btnSearchQUALALIO.Text = "Search"
+        Me.btnSearchQUALALIO.UseVisualStyleBackColor = True
         '
-        'lbARVIGO
+        'lbQUALALIO
         '
-        Me.lbARVIGO.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
-        Me.lbARVIGO.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbARVIGO.FormattingEnabled = True
-        Me.lbARVIGO.ItemHeight = 14
-        Me.lbARVIGO.Location = New System.Drawing.Point(6, 19)
-        Me.lbARVIGO.Name = "lbARVIGO"
-        Me.lbARVIGO.Size = New System.Drawing.Size(331, 60)
-        Me.lbARVIGO.TabIndex = 1
+        Me.lbQUALALIO.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
+        Me.lbQUALALIO.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbQUALALIO.FormattingEnabled = True
+        Me.lbQUALALIO.ItemHeight = 14
+        Me.lbQUALALIO.Location = New System.Drawing.Point(6, 19)
+        Me.lbQUALALIO.Name = "lbQUALALIO"
+        Me.lbQUALALIO.Size = New System.Drawing.Size(331, 60)
+        Me.lbQUALALIO.TabIndex = 1
         '
         'gbNetworkAdapter
         '
@@ -1194,17 +1194,17 @@ Partial Class Main
         Me.AboutToolStripMenuItem.Text = "About"
         Me.AboutToolStripMenuItem.Visible = False
         '
-        'tcARVIGO
+        'tcQUALALIO
         '
-        Me.tcARVIGO.Controls.Add(Me.ARVIGOmoto3)
-        Me.tcARVIGO.Controls.Add(Me.NetworkSetup)
-        Me.tcARVIGO.Controls.Add(Me.Calibration)
-        Me.tcARVIGO.Controls.Add(Me.ARVIGOnano)
-        Me.tcARVIGO.Location = New System.Drawing.Point(12, 128)
-        Me.tcARVIGO.Name = "tcARVIGO"
-        Me.tcARVIGO.SelectedIndex = 0
-        Me.tcARVIGO.Size = New System.Drawing.Size(951, 592)
-        Me.tcARVIGO.TabIndex = 120
+        Me.tcQUALALIO.Controls.Add(Me.ARVIGOmoto3)
+        Me.tcQUALALIO.Controls.Add(Me.NetworkSetup)
+        Me.tcQUALALIO.Controls.Add(Me.Calibration)
+        Me.tcQUALALIO.Controls.Add(Me.ARVIGOnano)
+        Me.tcQUALALIO.Location = New System.Drawing.Point(12, 128)
+        Me.tcQUALALIO.Name = "tcQUALALIO"
+        Me.tcQUALALIO.SelectedIndex = 0
+        Me.tcQUALALIO.Size = New System.Drawing.Size(951, 592)
+        Me.tcQUALALIO.TabIndex = 120
         '
         'ARVIGOmoto3
         '
@@ -3016,7 +3016,7 @@ Partial Class Main
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(988, 766)
         Me.Controls.Add(Me.StatusStrip1)
-        Me.Controls.Add(Me.tcARVIGO)
+        Me.Controls.Add(Me.tcQUALALIO)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Controls.Add(Me.pbLogo1)
         Me.Controls.Add(Me.gbNetworkAdapter)
@@ -3045,7 +3045,7 @@ Partial Class Main
         CType(Me.pbLogo1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
-        Me.tcARVIGO.ResumeLayout(False)
+        Me.tcQUALALIO.ResumeLayout(False)
         Me.ARVIGOmoto3.ResumeLayout(False)
         Me.ARVIGOmoto3.PerformLayout()
         Me.gbdbtolevel.ResumeLayout(False)
