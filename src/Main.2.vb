@@ -221,6 +221,18 @@ Partial Public Class Main
         btnSetEth1new.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Both lists are owner-drawn, so their entries are drawn here.
+    ''' </summary>
+    Private Sub lbDrawItem(sender As Object, e As DrawItemEventArgs) Handles lbQUALALIO.DrawItem, lbNetworkAdapter.DrawItem
+        If e.Index < 0 Then
+            Exit Sub
+        End If
+        e.DrawBackground()
+        e.Graphics.DrawString(CStr(sender.Items(e.Index)), e.Font, New SolidBrush(e.ForeColor), e.Bounds)
+        e.DrawFocusRectangle()
+    End Sub
+
     Private Sub lbNetworkAdapter_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbNetworkAdapter.SelectedIndexChanged
         IP = CStr(lbNetworkAdapter.SelectedItem)
     End Sub

@@ -36,16 +36,13 @@ Module xPico
         ' search.
         IP_UDP(1) = ""
         AvailableData = client.Available
-        ' The 4 matches the size of the search packet, which this socket can receive back because
-        ' it is bound to the same port. Each reply counts as 30 bytes, so 64 waiting bytes give
-        ' (64 - 4) / 30 = 2 devices. The Double result is rounded to Integer.
-        AvailableDevices = (AvailableData - 4) / 30
-        ' Caps the count at the last index both arrays can hold. Extra replies are still read by
-        ' the outer loop, which restarts at slot 0.
+        ' Available counts only the first waiting datagram under Mono on Linux (our own 4-byte
+        ' search packet, which this socket receives back because it is bound to the same port),
+        ' so the receive loop runs to the last slot both arrays can hold and the devices are
+        ' counted by what it receives. Extra replies are still read by the outer loop, which
+        ' restarts at slot 0.
         Dim lastIndex As Integer = Math.Min(UBound(IP_UDP), UBound(MAC_UDP))
-        If AvailableDevices > lastIndex Then
-            AvailableDevices = lastIndex
-        End If
+        AvailableDevices = lastIndex
         While AvailableData > 0
             ' Slot 0 takes the first datagram, which is never parsed for a MAC. Device entries
             ' start at 1, so the listing below and the empty check use index 1.
@@ -99,6 +96,8 @@ Module xPico
                 firstLoop = True
             Next
         End While
+        ' Slot 0 holds our own search packet, and the loop left i at the number received.
+        AvailableDevices = i - 1
         For j = 1 To AvailableDevices Step 1
             xPicoArray = xPicoArray & IP_UDP(j) & "MAC: " & MAC_UDP(j) & vbCr
         Next

@@ -1,0 +1,59 @@
+#!/usr/bin/env bash
+# The test network: namespaces "pc" and "device" joined by a veth pair in 10.231.0.0/24, pc's only
+# route leading into it. In "device" run the device stand-in (Device/, its log in $DEVICE_LOG) and
+# the update stand-in (python3's web server on www/, as www.vendor.example); $STUBS and
+# $DEVICE_PID tell the tests where they are. COMMAND runs in "pc",
+# where the host name resolves to pc's address; then it is all taken down again.
+# Usage: stubs/testnet.sh [--second-adapter] COMMAND...
+set -u
+here=$(cd "$(dirname "$0")" && pwd)
+second=0
+if [ "${1:-}" = --second-adapter ]; then second=1; shift; fi
+export STUBS=$here DEVICE_LOG=${DEVICE_LOG:-/tmp/quavalia-device.log}
+
+down() {
+  [ -n "${pids:-}" ] && kill $pids 2>/dev/null
+  ip netns del pc 2>/dev/null
+  ip netns del device 2>/dev/null
+  rm -rf /etc/netns/pc
+}
+down
+trap down EXIT
+
+ip netns add pc
+ip netns add device
+ip link add veth-pc type veth peer name veth-dev
+ip link set veth-pc netns pc
+ip link set veth-dev netns device
+ip -n pc addr add 10.231.0.1/24 dev veth-pc
+ip -n device addr add 10.231.0.2/24 dev veth-dev
+ip -n device addr add 10.231.0.3/24 dev veth-dev
+for ns in pc device; do ip -n $ns link set lo up; done
+ip -n pc link set veth-pc up
+ip -n device link set veth-dev up
+# On-link default routes: every address pc sends to, the broadcast included, goes into the veth,
+# and the device stays reachable wherever IP-SETUP moves it.
+ip -n pc route add default dev veth-pc
+ip -n device route add default dev veth-dev
+if [ $second = 1 ]; then
+  ip link add veth-pc2 type veth peer name veth-dev2
+  ip link set veth-pc2 netns pc
+  ip link set veth-dev2 netns device
+  ip -n pc addr add 10.231.1.1/24 dev veth-pc2
+  ip -n device addr add 10.231.1.2/24 dev veth-dev2
+  ip -n pc link set veth-pc2 up
+  ip -n device link set veth-dev2 up
+fi
+# The program reads the setup menu with Receive(buffer, ReceiveBufferSize) into a 100001-byte
+# buffer; pc gets the 64 KiB TCP receive buffer that Windows gives, not Linux's 128 KiB.
+ip netns exec pc sysctl -qw net.ipv4.tcp_rmem="4096 65536 6291456"
+mkdir -p /etc/netns/pc
+printf '127.0.0.1 localhost\n10.231.0.1 %s\n10.231.0.3 www.vendor.example\n' "$(hostname)" > /etc/netns/pc/hosts
+
+ip netns exec device mono "$here/Device/bin/Debug/net48/Device.exe" veth-dev 10.231.0.2/24 > "$DEVICE_LOG" 2>&1 &
+pids=$!
+export DEVICE_PID=$!
+ip netns exec device python3 -m http.server 80 --bind 10.231.0.3 --directory "$here/www" > /dev/null 2>&1 &
+pids="$pids $!"
+sleep 2
+ip netns exec pc "$@"
