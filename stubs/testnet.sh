@@ -27,7 +27,8 @@ ip link set veth-pc netns pc
 ip link set veth-dev netns device
 ip -n pc addr add 10.231.0.1/24 dev veth-pc
 ip -n device addr add 10.231.0.2/24 dev veth-dev
-ip -n device addr add 10.231.0.3/24 dev veth-dev
+# The update stand-in's address is apart from the device's, which IP-SETUP moves.
+ip -n device addr add 10.231.9.3/32 dev lo
 for ns in pc device; do ip -n $ns link set lo up; done
 ip -n pc link set veth-pc up
 ip -n device link set veth-dev up
@@ -48,12 +49,12 @@ fi
 # buffer; pc gets the 64 KiB TCP receive buffer that Windows gives, not Linux's 128 KiB.
 ip netns exec pc sysctl -qw net.ipv4.tcp_rmem="4096 65536 6291456"
 mkdir -p /etc/netns/pc
-printf '127.0.0.1 localhost\n10.231.0.1 %s\n10.231.0.3 www.vendor.example\n' "$(hostname)" > /etc/netns/pc/hosts
+printf '127.0.0.1 localhost\n10.231.0.1 %s\n10.231.9.3 www.vendor.example\n' "$(hostname)" > /etc/netns/pc/hosts
 
 ip netns exec device mono "$here/Device/bin/Debug/net48/Device.exe" veth-dev 10.231.0.2/24 > "$DEVICE_LOG" 2>&1 &
 pids=$!
 export DEVICE_PID=$!
-ip netns exec device python3 -m http.server 80 --bind 10.231.0.3 --directory "$here/www" > /dev/null 2>&1 &
+ip netns exec device python3 -m http.server 80 --bind 10.231.9.3 --directory "$here/www" > /dev/null 2>&1 &
 pids="$pids $!"
 sleep 2
 ip netns exec pc "$@"

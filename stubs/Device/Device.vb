@@ -99,8 +99,8 @@ Module Device
                 AndAlso Packet(14) = Mac(4) AndAlso Packet(15) = Mac(5) Then
                 Dim NewAddress As String = String.Join(".", Packet(16), Packet(17), Packet(18), Packet(19))
                 Log("IP-SETUP " & NewAddress)
-                RunIp("addr add " & NewAddress & "/" & PrefixLength & " dev " & Iface)
                 RunIp("addr del " & Address & "/" & PrefixLength & " dev " & Iface)
+                RunIp("addr add " & NewAddress & "/" & PrefixLength & " dev " & Iface)
                 Address = NewAddress
             End If
         End While
