@@ -56,5 +56,8 @@ pids=$!
 export DEVICE_PID=$!
 ip netns exec device python3 -m http.server 80 --bind 10.231.9.3 --directory "$here/www" > /dev/null 2>&1 &
 pids="$pids $!"
-sleep 2
+for i in $(seq 60); do
+  ip netns exec device ss -ltn | grep -q ':80 ' && ip netns exec device ss -ltn | grep -q ':9999 ' && break
+  sleep 0.5
+done
 ip netns exec pc "$@"
