@@ -244,6 +244,7 @@ Partial Public Class Main
             Eth1Protocol = "CC"
         End If
     End Sub
+
     Private Sub cbFBLBlockEdited(sender As Object, e As EventArgs) Handles cbFaderBlock.SelectedValueChanged, cbFaderBlock.SelectedIndexChanged, cbButtonBlock.SelectedValueChanged, cbButtonBlock.SelectedIndexChanged, cbLEDBlock.SelectedValueChanged, cbLEDBlock.SelectedIndexChanged
         Dim action As String = sender.Name.ToString
         Dim value As String = sender.SelectedIndex.ToString
