@@ -25,11 +25,13 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub NoServerCouldNotCheck()
-        ' The update stand-in's address leaves the test network for this test.
+        ' The update stand-in's address moves to pc itself, where no web server listens.
         Shell("ip -n device addr del 10.231.9.3/32 dev lo", AppWinStyle.Hide, True)
+        Shell("ip addr add 10.231.9.3/32 dev lo", AppWinStyle.Hide, True)
         Try
             Assert.True(CheckSays("Could not check Software version!"))
         Finally
+            Shell("ip addr del 10.231.9.3/32 dev lo", AppWinStyle.Hide, True)
             Shell("ip -n device addr add 10.231.9.3/32 dev lo", AppWinStyle.Hide, True)
         End Try
     End Sub
