@@ -64,10 +64,10 @@ Public Module GUI
     Public Sub VisibleComboBox(ByVal CB As ComboBox, ByVal State As Boolean)
         ' Invoke is synchronous: the caller blocks until the UI thread runs the call. If the UI
         ' thread is waiting on this caller, both hang.
-        If CB.InvokeRequired Then
+        If CB.FindForm().InvokeRequired Then
             ' The Object array must list the arguments in the delegate's order. On the UI thread
             ' InvokeRequired is False, so the Else branch runs.
-            CB.Invoke(New VisibleComboBoxDelegate(AddressOf VisibleComboBox), New Object() {CB, State})
+            CB.FindForm().Invoke(New VisibleComboBoxDelegate(AddressOf VisibleComboBox), New Object() {CB, State})
         Else
             CB.Visible = State
         End If
@@ -213,16 +213,16 @@ Public Module GUI
     End Sub
 
     Public Sub AppendTextBoxes(ByVal TB As TextBox, ByVal txt As String)
-        If TB.InvokeRequired Then
-            TB.Invoke(New AppendTextBoxDelegate(AddressOf AppendTextBoxes), New Object() {TB, txt})
+        If TB.FindForm().InvokeRequired Then
+            TB.FindForm().Invoke(New AppendTextBoxDelegate(AddressOf AppendTextBoxes), New Object() {TB, txt})
         Else
             TB.Text = txt
         End If
     End Sub
 
     Public Sub AppendMaskedTextBoxes(ByVal MTB As MaskedTextBox, ByVal txt As String)
-        If MTB.InvokeRequired Then
-            MTB.Invoke(New AppendMaskedTextBoxDelegate(AddressOf AppendMaskedTextBoxes), New Object() {MTB, txt})
+        If MTB.FindForm().InvokeRequired Then
+            MTB.FindForm().Invoke(New AppendMaskedTextBoxDelegate(AddressOf AppendMaskedTextBoxes), New Object() {MTB, txt})
         Else
             MTB.Text = txt
         End If
@@ -233,8 +233,8 @@ Public Module GUI
     ''' -1 clears the selection.
     ''' </summary>
     Public Sub AppendComboBoxes(ByVal CB As ComboBox, ByVal Nr As Integer)
-        If CB.InvokeRequired Then
-            CB.Invoke(New AppendComboBoxDelegate(AddressOf AppendComboBoxes), New Object() {CB, Nr})
+        If CB.FindForm().InvokeRequired Then
+            CB.FindForm().Invoke(New AppendComboBoxDelegate(AddressOf AppendComboBoxes), New Object() {CB, Nr})
         Else
             CB.SelectedIndex = Nr
         End If

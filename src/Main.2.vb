@@ -88,9 +88,13 @@ Partial Public Class Main
         time = 0
 
         ' tnSocket is closed after every run of BWSetEth, whether or not the range check passed.
-        tnSocket.Shutdown(SocketShutdown.Both)
-        tnSocket.Disconnect(True)
-        tnSocket.Close()
+        ' Out of range it is Nothing or already closed, and the handler goes on.
+        Try
+            tnSocket.Shutdown(SocketShutdown.Both)
+            tnSocket.Disconnect(True)
+            tnSocket.Close()
+        Catch ex As Exception
+        End Try
 
         If QUALALIOConnected = True Then
             ActivateQUALALIOButton()

@@ -17,6 +17,27 @@ Public Class NetworkSetupTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Sets ARVIGO IP as a user does and waits for the new search to list the device there.
+    ''' </summary>
+    Private Shared Sub MoveDevice(Address As String)
+        SearchDevice()
+        Act(Sub(F)
+                F.tcQUALALIO.SelectedTab = F.ARVIGOmoto3
+                F.mtbIPxPicoNew.Text = Address
+                F.btnSetxPicoIP.PerformClick()
+            End Sub)
+        Dim Moved As String = String.Join(".", Address.Split("."c).Select(Function(Octet) CInt(Octet)))
+        Assert.True(Until(Function(F) IPQualalio = Moved AndAlso CStr(F.lbQUALALIO.SelectedItem).StartsWith(Moved & " "), 30))
+    End Sub
+
+    Private Shared Sub Disconnect()
+        If Read(Function(F) QUALALIOConnected) Then
+            Act(Sub(F) F.btnConnect.PerformClick())
+            Until(Function(F) F.btnConnect.Enabled, 6)
+        End If
+    End Sub
+
     <Fact>
     Public Sub SetDspAddressThenGetShowsIt()
         SearchDevice()
@@ -28,6 +49,25 @@ Public Class NetworkSetupTests
         SetDsp("010.000.000.100")
         Assert.True(Until(Function(F) Not F.TimerSetGetDSP.Enabled AndAlso F.btnSetEth1new.Enabled, 30))
         Assert.Equal("010.000.000.100:48630", GetDsp())
+
+        ' Two more runs, each on a thread of its own, as the thread pool may hand them out, after
+        ' the Network Setup tab has been opened once with the TCP mode box hidden, as it starts.
+        Read(Function(F)
+                 F.cbTCPmodeEth1Get.Visible = False
+                 F.tcQUALALIO.SelectedTab = F.NetworkSetup
+                 F.tcQUALALIO.SelectedTab = F.ARVIGOmoto3
+                 Return True
+             End Function)
+        For Each Run As Integer In {1, 2}
+            Read(Function(F)
+                     F.tbEth1IPGet.Text = ""
+                     Return True
+                 End Function)
+            Dim Worker As New Threading.Thread(Sub() xPico.getDSPIP(MainForm()))
+            Worker.Start()
+            Assert.True(Worker.Join(30000), "run " & Run)
+            Assert.Equal("010.000.000.100", Read(Function(F) F.tbEth1IPGet.Text))
+        Next
     End Sub
 
     <Fact>
@@ -45,30 +85,32 @@ Public Class NetworkSetupTests
 
     <Fact>
     Public Sub DeviceInAnotherRangeIsNotSet()
-        Dim Device As String = SearchDevice()
-        IPQualalio = "10.232.0.2"
+        Disconnect()
+        MoveDevice("010.231.005.009")
         Try
+            Connect()
             SetDsp("010.000.000.124")
             Assert.True(Answered("Wrong IP-range!", 30))
             Assert.True(Until(Function(F) Not F.TimerSetGetDSP.Enabled AndAlso F.btnSetEth1new.Enabled, 30))
+            Assert.True(Read(Function(F) QUALALIOConnected AndAlso F.btnGetSettings.Enabled AndAlso F.btnConnect.Enabled))
         Finally
-            IPQualalio = Device
+            Disconnect()
+            MoveDevice("010.231.000.002")
         End Try
         Assert.Equal("010.000.000.100:48630", GetDsp())
     End Sub
 
     <Fact>
     Public Sub SetArvigoAddressMovesTheDevice()
-        For Each Address As String In {"010.231.000.009", "010.231.000.002"}
-            SearchDevice()
-            Act(Sub(F)
-                    F.tcQUALALIO.SelectedTab = F.ARVIGOmoto3
-                    F.mtbIPxPicoNew.Text = Address
-                    F.btnSetxPicoIP.PerformClick()
-                End Sub)
-            Dim Moved As String = String.Join(".", Address.Split("."c).Select(Function(Octet) CInt(Octet)))
-            Assert.True(Until(Function(F) IPQualalio = Moved AndAlso CStr(F.lbQUALALIO.SelectedItem).StartsWith(Moved & " "), 30))
-        Next
+        Disconnect()
+        MoveDevice("010.231.005.009")
+        Try
+            Connect()
+            Assert.True(Read(Function(F) QUALALIOConnected))
+        Finally
+            Disconnect()
+            MoveDevice("010.231.000.002")
+        End Try
     End Sub
 
 End Class

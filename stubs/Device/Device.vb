@@ -101,6 +101,9 @@ Module Device
                 Log("IP-SETUP " & NewAddress)
                 RunIp("addr del " & Address & "/" & PrefixLength & " dev " & Iface)
                 RunIp("addr add " & NewAddress & "/" & PrefixLength & " dev " & Iface)
+                ' Deleting the only address flushes the interface's routes: the on-link default
+                ' route comes back, so the module is reachable in any range.
+                RunIp("route replace default dev " & Iface)
                 Address = NewAddress
             End If
         End While
