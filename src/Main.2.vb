@@ -621,9 +621,9 @@ Partial Public Class Main
                     AmountDisableBank2 += 1
                 End If
 
-                ' When a bank would have no active fader, the box is unchecked again through
+                ' When the fader's bank would have no active fader, the box is unchecked again through
                 ' AppendCheckBoxes and Faderactive keeps its earlier value.
-                If AmountDisableBank1 = 16 Or AmountDisableBank2 = 16 Then
+                If (ValStr < 9 And AmountDisableBank1 = 16) Or (ValStr >= 9 And AmountDisableBank2 = 16) Then
                     MsgBox("At least 1 Fader needs to be active per Bank.", MsgBoxStyle.Critical, "Configuration not valid!")
                     AppendCheckBoxes(CType(sender, CheckBox), False)
 

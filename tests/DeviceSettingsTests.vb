@@ -22,8 +22,8 @@ Public Class DeviceSettingsTests
                      Box(F, "mtbB" & i).Text = (2000 + i).ToString()
                      Box(F, "mtbL" & i).Text = (3000 + i).ToString()
                  Next
+                 ' Bank 2 keeps all its faders disabled, as it starts.
                  F.cbF1dis.Checked = False
-                 F.cbF9dis.Checked = False
                  F.rbF1c_2.Checked = True
                  F.cbxHeartbeat.Checked = True
                  F.mtbHB.Text = "0500"
@@ -33,7 +33,7 @@ Public Class DeviceSettingsTests
                  Return True
              End Function)
         Assert.True(Until(Function(F) Took("#<10500")))
-        For Each Line As String In {"#S1", "#)a1", "#(a0", "#)b0", "#(b1", "#)i1", "#*a1001", "#[p60016", "#&52005", "#+53005", "#-06", "#-12"}
+        For Each Line As String In {"#S1", "#)a1", "#(a0", "#)b0", "#(b1", "#)i0", "#*a1001", "#[p60016", "#&52005", "#+53005", "#-06", "#-12"}
             Assert.True(Took(Line), Line)
         Next
 
@@ -92,14 +92,17 @@ Public Class DeviceSettingsTests
                  F.cbButtonOff.SelectedIndex = 8
                  Assert.Equal({"1", "8"}, {ButtonOn, ButtonOff})
 
-                 ' Bank 2 keeps fader 9 and bank 1 only fader 1 active.
-                 F.cbF9dis.Checked = False
+                 ' In single bank mode bank 1 keeps faders 1 and 2 active.
                  F.cbF1dis.Checked = False
-                 For i As Integer = 2 To 8
+                 F.cbF2dis.Checked = False
+                 For i As Integer = 3 To 8
                      CType(Box(F, "cbF" & i & "dis"), CheckBox).Checked = True
                  Next
                  Return True
              End Function)
+        Act(Sub(F) F.cbF2dis.Checked = True)
+        Assert.False(Answered("Configuration not valid!", 2))
+        Assert.True(Read(Function(F) F.cbF2dis.Checked AndAlso Faderactive(2) = "0"))
         Act(Sub(F) F.cbF1dis.Checked = True)
         Assert.True(Answered("Configuration not valid!"))
         Assert.True(Until(Function(F) Not F.cbF1dis.Checked AndAlso Faderactive(1) = "1"))
