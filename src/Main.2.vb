@@ -83,10 +83,6 @@ Partial Public Class Main
 
         tbEth1IPGet.Text = ""
 
-        TimerSetGetDSP.Enabled = False
-        pbProgressBar.Value = 0
-        time = 0
-
         ' tnSocket is closed after every run of BWSetEth, whether or not the range check passed.
         ' Out of range it is Nothing or already closed, and the handler goes on.
         Try
@@ -96,11 +92,7 @@ Partial Public Class Main
         Catch ex As Exception
         End Try
 
-        If QUALALIOConnected = True Then
-            ActivateQUALALIOButton()
-        Else
-            btnConnect.Enabled = True
-        End If
+        ActivateDSPButtons()
     End Sub
 
     Private Sub BWGetEth_DoWork(sender As Object, e As DoWorkEventArgs) Handles BWGetEth.DoWork
@@ -108,18 +100,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub BWGetEth_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BWGetEth.RunWorkerCompleted
-        TimerSetGetDSP.Enabled = False
-        pbProgressBar.Value = 0
-        time = 0
-
-        btnSearchQUALALIO.Enabled = True
-        btnGetEth1.Enabled = True
-        btnSetEth1new.Enabled = True
-        If QUALALIOConnected = True Then
-            ActivateQUALALIOButton()
-        Else
-            btnConnect.Enabled = True
-        End If
+        ActivateDSPButtons()
     End Sub
 
     ''' <summary>
@@ -421,6 +402,24 @@ Partial Public Class Main
         TimerSetGetDSP.Start()
     End Sub
 
+    ''' <summary>
+    ''' Ends a DSP address run: resets its progress bar and gives the buttons back.
+    ''' </summary>
+    Private Sub ActivateDSPButtons()
+        TimerSetGetDSP.Enabled = False
+        pbProgressBar.Value = 0
+        time = 0
+
+        btnSearchQUALALIO.Enabled = True
+        btnGetEth1.Enabled = True
+        btnSetEth1new.Enabled = True
+        If QUALALIOConnected = True Then
+            ActivateQUALALIOButton()
+        Else
+            btnConnect.Enabled = True
+        End If
+    End Sub
+
     Private Sub btnGetFWVersion_Click(sender As Object, e As EventArgs) Handles btnGetFWVersion.Click
         WhoSent = sender.Name.ToString
         SendToServer(GetFW)
@@ -621,8 +620,8 @@ Partial Public Class Main
                     AmountDisableBank2 += 1
                 End If
 
-                ' When the fader's bank would have no active fader, the box is unchecked again through
-                ' AppendCheckBoxes and Faderactive keeps its earlier value.
+                ' When the fader's bank would have no active fader, the box is unchecked again
+                ' through AppendCheckBoxes and Faderactive keeps its earlier value.
                 If (ValStr < 9 And AmountDisableBank1 = 16) Or (ValStr >= 9 And AmountDisableBank2 = 16) Then
                     MsgBox("At least 1 Fader needs to be active per Bank.", MsgBoxStyle.Critical, "Configuration not valid!")
                     AppendCheckBoxes(CType(sender, CheckBox), False)
