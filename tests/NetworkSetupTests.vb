@@ -31,13 +31,6 @@ Public Class NetworkSetupTests
         Assert.True(Until(Function(F) IPQualalio = Moved AndAlso CStr(F.lbQUALALIO.SelectedItem).StartsWith(Moved & " "), 30))
     End Sub
 
-    Private Shared Sub Disconnect()
-        If Read(Function(F) QUALALIOConnected) Then
-            Act(Sub(F) F.btnConnect.PerformClick())
-            Until(Function(F) F.btnConnect.Enabled, 6)
-        End If
-    End Sub
-
     <Fact>
     Public Sub SetDspAddressThenGetShowsIt()
         SearchDevice()

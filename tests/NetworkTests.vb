@@ -37,10 +37,7 @@ Public Class NetworkTests
 
     <Fact>
     Public Sub RefusedConnectionIsReported()
-        If Read(Function(F) QUALALIOConnected) Then
-            Act(Sub(F) F.btnConnect.PerformClick())
-            Until(Function(F) F.btnConnect.Enabled, 6)
-        End If
+        Disconnect()
         Dim Device As String = SearchDevice()
         ' Nothing listens on the data port at pc's own address.
         IPQualalio = "10.231.0.1"

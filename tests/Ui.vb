@@ -90,6 +90,16 @@ Public Module Ui
     End Sub
 
     ''' <summary>
+    ''' Disconnects when connected and waits for Connect to come back.
+    ''' </summary>
+    Public Sub Disconnect()
+        If Read(Function(F) QUALALIOConnected) Then
+            Act(Sub(F) F.btnConnect.PerformClick())
+            Until(Function(F) F.btnConnect.Enabled, 6)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' The lines the device stand-in has taken so far.
     ''' </summary>
     Public Function DeviceLog() As String()
