@@ -156,7 +156,7 @@ Partial Public Class Main
         Try
             ' Any download or parse failure lands in the Catch below, because GetWebPage returns
             ' an empty string on error and LoadXml throws on it.
-            XMLVersionInfo.LoadXml(GetWebPage("http://www.vendor.example/fileadmin/user_upload/Produkte/01-ARVIGO/ARVIGOmoto/Symetrix/ARVIGOmotoSymetrix.xml"))
+            XMLVersionInfo.LoadXml(GetWebPage("https://www.vendor.example/fileadmin/user_upload/Produkte/01-ARVIGO/ARVIGOmoto/Symetrix/ARVIGOmotoSymetrix.xml"))
             ' The file's text holds "version@link". A text without "@" makes arr(1) throw, which
             ' is also reported as a failed check.
             Dim arr() As String = XMLVersionInfo.InnerText.Split(CChar("@"))

@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # The test network: namespaces "pc" and "device" joined by a veth pair in 10.231.0.0/24, pc's only
 # route leading into it. In "device" run the device stand-in (Device/, its log in $DEVICE_LOG) and
-# the update stand-in (python3's web server on www/, as www.vendor.example); $STUBS and
+# the update stand-in (python3's web server on www/, as https://www.vendor.example, with a
+# certificate made for the run that Mono trusts through a store of the run's own); $STUBS and
 # $DEVICE_PID tell the tests where they are. COMMAND runs in "pc",
 # where the host name resolves to pc's address; then it is all taken down again.
 # Usage: stubs/testnet.sh [--second-adapter] COMMAND...
@@ -15,7 +16,7 @@ down() {
   [ -n "${pids:-}" ] && kill $pids 2>/dev/null
   ip netns del pc 2>/dev/null
   ip netns del device 2>/dev/null
-  rm -rf /etc/netns/pc
+  rm -rf /etc/netns/pc ${certs:-}
 }
 down
 trap down EXIT
@@ -54,10 +55,20 @@ printf '127.0.0.1 localhost\n10.231.0.1 %s\n10.231.9.3 www.vendor.example\n' "$(
 ip netns exec device mono "$here/Device/bin/Debug/net48/Device.exe" veth-dev 10.231.0.2/24 > "$DEVICE_LOG" 2>&1 &
 pids=$!
 export DEVICE_PID=$!
-ip netns exec device python3 -m http.server 80 --bind 10.231.9.3 --directory "$here/www" > /dev/null 2>&1 &
+certs=$(mktemp -d)
+export XDG_CONFIG_HOME=$certs
+openssl req -x509 -newkey rsa:2048 -nodes -days 2 -subj /CN=www.vendor.example \
+  -addext subjectAltName=DNS:www.vendor.example -keyout "$certs/key.pem" -out "$certs/cert.pem" 2> /dev/null
+cert-sync --quiet --user "$certs/cert.pem" > /dev/null
+ip netns exec device python3 -c 'import functools, http.server, ssl, sys
+server = http.server.HTTPServer(("10.231.9.3", 443), functools.partial(http.server.SimpleHTTPRequestHandler, directory=sys.argv[1]))
+tls = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER)
+tls.load_cert_chain(sys.argv[2] + "/cert.pem", sys.argv[2] + "/key.pem")
+server.socket = tls.wrap_socket(server.socket, server_side=True)
+server.serve_forever()' "$here/www" "$certs" > /dev/null 2>&1 &
 pids="$pids $!"
 for i in $(seq 60); do
-  ip netns exec device ss -ltn | grep -q ':80 ' && ip netns exec device ss -ltn | grep -q ':9999 ' && break
+  ip netns exec device ss -ltn | grep -q ':443 ' && ip netns exec device ss -ltn | grep -q ':9999 ' && break
   sleep 0.5
 done
 ip netns exec pc "$@"
