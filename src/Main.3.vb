@@ -210,11 +210,11 @@ Partial Public Class Main
             TextReader = New StreamReader(ReceiveStream, Encoding.UTF8)
 
             Result = TextReader.ReadToEnd()
-
-            WebResp.Close()
-            TextReader.Close()
         Catch ex As Exception
             Result = String.Empty
+        Finally
+            If WebResp IsNot Nothing Then WebResp.Close()
+            If TextReader IsNot Nothing Then TextReader.Close()
         End Try
 
         Return Result

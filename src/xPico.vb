@@ -465,7 +465,7 @@ Module xPico
             End If
 
         Catch ex As Exception
-
+            tnSocket.Close()
         End Try
     End Sub
     ''' <summary>
