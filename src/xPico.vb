@@ -28,10 +28,10 @@ Module xPico
         Dim AvailableDevices As Integer
         Dim i As Integer
         Dim j As Integer
-        Dim PolycomSplit() As String
+        Dim AddressParts() As String
         Dim firstLoop As Boolean = False
         Dim hexInput(5) As String
-        Dim xPicoArray As String = ""
+        Dim DeviceList As String = ""
         ' Clearing slot 1 lets the check after the loop tell whether any device answered in this
         ' search.
         IP_UDP(1) = ""
@@ -83,8 +83,8 @@ Module xPico
                     MAC_UDP(i) = hexInput(0) & ":" & hexInput(1) & ":" & hexInput(2) & ":" & hexInput(3) & ":" & hexInput(4) & ":" & hexInput(5)
                 End If
                 IP_UDP(i) = receivePoint.ToString()
-                PolycomSplit = Split(IP_UDP(i), ":")
-                IP_UDP(i) = PolycomSplit(0)
+                AddressParts = Split(IP_UDP(i), ":")
+                IP_UDP(i) = AddressParts(0)
                 Dim Count As Integer = IP_UDP(i).Length
                 ' Pads the address to 19 characters so the "MAC:" column lines up. An 8-character
                 ' address gets 11 spaces.
@@ -99,7 +99,7 @@ Module xPico
         ' Slot 0 holds our own search packet, and the loop left i at the number received.
         AvailableDevices = i - 1
         For j = 1 To AvailableDevices Step 1
-            xPicoArray = xPicoArray & IP_UDP(j) & "MAC: " & MAC_UDP(j) & vbCr
+            DeviceList = DeviceList & IP_UDP(j) & "MAC: " & MAC_UDP(j) & vbCr
         Next
         If IP_UDP(1) = Nothing Then
             QualalioFound = False
@@ -108,7 +108,7 @@ Module xPico
             QualalioFound = True
         End If
         Main.lbQUALALIO.Items.Clear()
-        XpicoDevices = Split(xPicoArray, vbCr)
+        XpicoDevices = Split(DeviceList, vbCr)
         Array.Sort(XpicoDevices)
         Main.lbQUALALIO.Items.AddRange(XpicoDevices)
         ' AvailableData is 0 here, because the receive loop only ends when no data is left, so
@@ -140,7 +140,7 @@ Module xPico
                     ' suppress-go-ahead options. These bytes, and 0, become spaces so the
                     ' negotiation does not end up in the parsed text. The loop needs inStream to
                     ' hold at least 10001 bytes.
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -153,33 +153,33 @@ Module xPico
         End Try
     End Sub
     Public Sub SendNewxPicoIP()
-        Dim temparray() As String
-        Dim arraySort As String
-        Dim MACarray() As String
+        Dim IPParts() As String
+        Dim SelectedEntry As String
+        Dim MACParts() As String
         Main.TimerXPico.Enabled = True
         receivePoint = New System.Net.IPEndPoint(System.Net.IPAddress.Any, 30718)
         client = New UdpClient(30718)
-        Dim SearchPackage(19) As Byte
-        SearchPackage(0) = 0
-        SearchPackage(1) = 0
-        SearchPackage(2) = 0
-        SearchPackage(3) = 252
-        SearchPackage(4) = 73
-        SearchPackage(5) = 80
-        SearchPackage(6) = 45
-        SearchPackage(7) = 83
-        SearchPackage(8) = 69
-        SearchPackage(9) = 84
-        SearchPackage(10) = 85
-        SearchPackage(11) = 80
-        SearchPackage(12) = 0
-        SearchPackage(13) = 0
-        SearchPackage(14) = 0
-        SearchPackage(15) = 0
-        SearchPackage(16) = 0
-        SearchPackage(17) = 0
-        SearchPackage(18) = 0
-        SearchPackage(19) = 0
+        Dim SetIPPackage(19) As Byte
+        SetIPPackage(0) = 0
+        SetIPPackage(1) = 0
+        SetIPPackage(2) = 0
+        SetIPPackage(3) = 252
+        SetIPPackage(4) = 73
+        SetIPPackage(5) = 80
+        SetIPPackage(6) = 45
+        SetIPPackage(7) = 83
+        SetIPPackage(8) = 69
+        SetIPPackage(9) = 84
+        SetIPPackage(10) = 85
+        SetIPPackage(11) = 80
+        SetIPPackage(12) = 0
+        SetIPPackage(13) = 0
+        SetIPPackage(14) = 0
+        SetIPPackage(15) = 0
+        SetIPPackage(16) = 0
+        SetIPPackage(17) = 0
+        SetIPPackage(18) = 0
+        SetIPPackage(19) = 0
         ' A comma separator is accepted as well as a dot, and the choice is stored in the shared
         ' Germany flag.
         If Main.mtbIPxPicoNew.Text.Contains(",") Then
@@ -188,41 +188,25 @@ Module xPico
             Germany = False
         End If
         If Germany Then
-            temparray = Split(Main.mtbIPxPicoNew.Text, ",")
+            IPParts = Split(Main.mtbIPxPicoNew.Text, ",")
         Else
-            temparray = Split(Main.mtbIPxPicoNew.Text, ".")
+            IPParts = Split(Main.mtbIPxPicoNew.Text, ".")
         End If
-        arraySort = CStr(Main.lbQUALALIO.SelectedItem)
+        SelectedEntry = CStr(Main.lbQUALALIO.SelectedItem)
         ' The list entry ends with the MAC, so the last five characters are its last two bytes,
         ' e.g. "...:AB:CD" gives "AB:CD".
-        arraySort = Right(arraySort, 5)
-        MACarray = Split(arraySort, ":")
-        Dim int0 As Integer = Convert.ToInt32(temparray(0))
-        Dim int1 As Integer = Convert.ToInt32(temparray(1))
-        Dim int2 As Integer = Convert.ToInt32(temparray(2))
-        Dim int3 As Integer = Convert.ToInt32(temparray(3))
-
-        Dim intMAC0 As Integer = Convert.ToInt32(MACarray(0), 16)
-        Dim intMAC1 As Integer = Convert.ToInt32(MACarray(1), 16)
-
+        SelectedEntry = Right(SelectedEntry, 5)
+        MACParts = Split(SelectedEntry, ":")
         ' Convert.ToByte throws an OverflowException for an octet above 255 or below 0.
         ' Non-numeric parts or fewer than four parts also throw, and nothing in this method
         ' catches it.
-        Dim byte0 As Byte = Convert.ToByte(int0)
-        Dim byte1 As Byte = Convert.ToByte(int1)
-        Dim byte2 As Byte = Convert.ToByte(int2)
-        Dim byte3 As Byte = Convert.ToByte(int3)
-
-        Dim byte4 As Byte = Convert.ToByte(intMAC0)
-        Dim byte5 As Byte = Convert.ToByte(intMAC1)
-
-        SearchPackage(14) = byte4
-        SearchPackage(15) = byte5
-        SearchPackage(16) = byte0
-        SearchPackage(17) = byte1
-        SearchPackage(18) = byte2
-        SearchPackage(19) = byte3
-        client.Send(SearchPackage, SearchPackage.Length, "255.255.255.255", 30718)
+        SetIPPackage(14) = Convert.ToByte(Convert.ToInt32(MACParts(0), 16))
+        SetIPPackage(15) = Convert.ToByte(Convert.ToInt32(MACParts(1), 16))
+        SetIPPackage(16) = Convert.ToByte(Convert.ToInt32(IPParts(0)))
+        SetIPPackage(17) = Convert.ToByte(Convert.ToInt32(IPParts(1)))
+        SetIPPackage(18) = Convert.ToByte(Convert.ToInt32(IPParts(2)))
+        SetIPPackage(19) = Convert.ToByte(Convert.ToInt32(IPParts(3)))
+        client.Send(SetIPPackage, SetIPPackage.Length, "255.255.255.255", 30718)
         System.Threading.Thread.Sleep(250)
         ' The socket on 30718 must be closed before SearchQUALALIO binds the same port again.
         client.Close()
@@ -239,14 +223,8 @@ Module xPico
     End Sub
 
     Public Sub Connect(ByVal IP As String, ByVal Port As String)
-        Dim IPAddress As String = ""
-        Dim PortAddress As String = ""
-        IPAddress = IP
-        PortAddress = Port
-        Dim buffer As [String] = String.Empty
-        Dim loopCount As Integer = 0
-        remoteIPAddress = System.Net.IPAddress.Parse(IPAddress.Trim())
-        ep = New IPEndPoint(remoteIPAddress, CInt(PortAddress.Trim()))
+        remoteIPAddress = System.Net.IPAddress.Parse(IP.Trim())
+        ep = New IPEndPoint(remoteIPAddress, CInt(Port.Trim()))
         tnSocket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
         ' If the connection fails, a message is shown and tnSocket stays unconnected, so later
         ' sends on it throw. Errors while parsing the IP or port are not caught here.
@@ -289,7 +267,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -340,7 +318,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -358,7 +336,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -375,7 +353,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -392,7 +370,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -412,7 +390,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -431,7 +409,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -502,7 +480,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -522,7 +500,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -542,7 +520,7 @@ Module xPico
                     tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                     Dim i As Integer
                     For i = 0 To 10000
-                        If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                        If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                             inStream(i) = 32
                         End If
                     Next i
@@ -559,7 +537,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -574,7 +552,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -589,7 +567,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -604,7 +582,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -619,7 +597,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -644,7 +622,7 @@ Module xPico
                 tnSocket.Receive(inStream, tnSocket.ReceiveBufferSize, 0)
                 Dim i As Integer
                 For i = 0 To 10000
-                    If CInt(inStream(i)) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or CInt(inStream(i)) = 255 Or CInt(inStream(i)) = 251 Then
+                    If inStream(i) = 0 Or inStream(i) = 1 Or inStream(i) = 3 Or inStream(i) = 255 Or inStream(i) = 251 Then
                         inStream(i) = 32
                     End If
                 Next i
@@ -661,7 +639,6 @@ Module xPico
 
     Public Function IsValidIPAddress(strIPAddress As String) As Boolean
         Dim arrIPAddress As Object
-        Dim ipValue As Byte
         Dim octet As Long
         Dim finalOctet As Long
         '  Set default response to false
@@ -706,7 +683,7 @@ exitFunction:
     End Function
     Public Function IPmodify(IPaddress As String) As String
         Dim SplitIP(3) As String
-        Dim newIpHardCopy(3) As Integer
+        Dim Octets(3) As Integer
         If IPaddress.Contains(",") Then
             Germany = True
         Else
@@ -718,8 +695,8 @@ exitFunction:
             SplitIP = Split(IPaddress, ".")
         End If
         For i As Integer = 0 To 3 Step 1
-            newIpHardCopy(i) = CInt(SplitIP(i))
+            Octets(i) = CInt(SplitIP(i))
         Next i
-        IPmodify = Convert.ToString(newIpHardCopy(0)) + "." + Convert.ToString(newIpHardCopy(1)) + "." + Convert.ToString(newIpHardCopy(2)) + "." + Convert.ToString(newIpHardCopy(3))
+        IPmodify = Convert.ToString(Octets(0)) + "." + Convert.ToString(Octets(1)) + "." + Convert.ToString(Octets(2)) + "." + Convert.ToString(Octets(3))
     End Function
 End Module
