@@ -35,7 +35,7 @@ Module GlobaleVariabeln
 
     Public QUALALIOConnected As Boolean = False
 
-    Public WrongAdapater As Boolean
+    Public WrongAdapter As Boolean
     Public Multinetwork As Boolean
     Public IPSelected As Boolean
 

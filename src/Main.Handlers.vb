@@ -13,23 +13,23 @@ Partial Public Class Main
     Private Sub BWSetEth_DoWork(sender As Object, e As DoWorkEventArgs) Handles BWSetEth.DoWork
         If Multinetwork = True Then
             ' In multi-adapter mode IP is used as it stands and is not read from the host.
-            IPQualalioArray = IPQualalio.Split(CType(".", Char))
-            IPArray = IP.Split(CType(".", Char))
+            IPQualalioArray = IPQualalio.Split("."c)
+            IPArray = IP.Split("."c)
 
             If IPArray(0) = IPQualalioArray(0) Then
                 If IPArray(1) = IPQualalioArray(1) Then
                     If IPArray(2) = IPQualalioArray(2) Then
-                        WrongAdapater = False
+                        WrongAdapter = False
                         ' The new DSP address is sent only when the device is in range.
                         xPico.setnewDSPIP()
                     Else
-                        WrongAdapater = True
+                        WrongAdapter = True
                     End If
                 Else
-                    WrongAdapater = True
+                    WrongAdapter = True
                 End If
             Else
-                WrongAdapater = True
+                WrongAdapter = True
             End If
         Else
             Dim localIPs As IPAddress() = GetHostEntry(GetHostName()).AddressList
@@ -44,28 +44,28 @@ Partial Public Class Main
                 End If
             Next
 
-            IPQualalioArray = IPQualalio.Split(CType(".", Char))
-            IPArray = IP.Split(CType(".", Char))
+            IPQualalioArray = IPQualalio.Split("."c)
+            IPArray = IP.Split("."c)
 
             If IPArray(0) = IPQualalioArray(0) Then
                 If IPArray(1) = IPQualalioArray(1) Then
                     If IPArray(2) = IPQualalioArray(2) Then
-                        WrongAdapater = False
+                        WrongAdapter = False
                         xPico.setnewDSPIP()
                     Else
-                        WrongAdapater = True
+                        WrongAdapter = True
                     End If
                 Else
-                    WrongAdapater = True
+                    WrongAdapter = True
                 End If
             Else
-                WrongAdapater = True
+                WrongAdapter = True
             End If
         End If
 
 
         ' The message names the adapter choice only in multi-adapter mode.
-        If WrongAdapater = True Then
+        If WrongAdapter = True Then
             If Multinetwork = True Then
                 MsgBox("The selected FALERA Is either In the wrong IP-range Or you've selected the wrong network adapter on the network setup page.", MsgBoxStyle.Critical, "Wrong IP-range!")
             Else
@@ -348,7 +348,7 @@ Partial Public Class Main
         System.Threading.Thread.Sleep(50)
 
         If Nexia = False Then
-            SendToServer("!System0]")
+            SendToServer(DSPTesiraSet)
         Else
             SendToServer(DSPNexiaSet)
         End If
@@ -604,7 +604,7 @@ Partial Public Class Main
             ' A checked box means the fader is disabled, so Faderactive becomes "0"; unchecked
             ' gives "1".
             Dim cbox As CheckBox = CType(gbFader.Controls.Item("cbF" & ValStr & "dis"), CheckBox)
-            If CType(cbox, CheckBox).Checked = False Then
+            If cbox.Checked = False Then
                 Faderactive(CInt(ValStr)) = "1"
                 ' Faders 1 to 8 count toward bank 1, 9 to 16 toward bank 2; the text ValStr is
                 ' converted to a number for this comparison.
@@ -703,15 +703,15 @@ Partial Public Class Main
             For v As Integer = 1 To AmountFader
                 ' Faders are addressed by letter: 1 gives "a", 8 gives "h", 16 gives "p".
                 Letter = Chr(v + 96)
-                SendToServer(FaderactiveCmd & CStr(Letter) & Faderactive(v))
+                SendToServer(FaderactiveCmd & Letter & Faderactive(v))
                 System.Threading.Thread.Sleep(50)
-                SendToServer(FadercurveCmd & CStr(Letter) & FaderLinLog(v))
+                SendToServer(FadercurveCmd & Letter & FaderLinLog(v))
                 System.Threading.Thread.Sleep(50)
                 mtb = CType(gbFader.Controls.Item("mtbF" & v.ToString), MaskedTextBox)
-                SendToServer(FaderIDCmd & CStr(Letter) & mtb.Text)
+                SendToServer(FaderIDCmd & Letter & mtb.Text)
                 System.Threading.Thread.Sleep(50)
                 mtb = CType(gbFader.Controls.Item("mtbmaxF" & v.ToString), MaskedTextBox)
-                SendToServer(FaderMaxCmd & CStr(Letter) & mtb.Text)
+                SendToServer(FaderMaxCmd & Letter & mtb.Text)
                 System.Threading.Thread.Sleep(50)
             Next
 

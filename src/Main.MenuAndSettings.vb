@@ -148,10 +148,10 @@ Partial Public Class Main
     End Sub
 
     Private Sub CheckForSWUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckForSWUpdateToolStripMenuItem.Click
-        CheckFWVersion()
+        CheckSWVersion()
     End Sub
 
-    Sub CheckFWVersion()
+    Sub CheckSWVersion()
         Dim XMLVersionInfo As New XmlDocument
         Try
             ' Any download or parse failure lands in the Catch below, because GetWebPage returns
@@ -159,15 +159,14 @@ Partial Public Class Main
             XMLVersionInfo.LoadXml(GetWebPage("https://www.vendor.example/fileadmin/user_upload/Produkte/01-ARVIGO/ARVIGOmoto/Symetrix/ARVIGOmotoSymetrix.xml"))
             ' The file's text holds "version@link". A text without "@" makes arr(1) throw, which
             ' is also reported as a failed check.
-            Dim arr() As String = XMLVersionInfo.InnerText.Split(CChar("@"))
-            Dim VersionBlaBlubb As String = arr(0)
+            Dim arr() As String = XMLVersionInfo.InnerText.Split("@"c)
+            Dim PublishedVersionText As String = arr(0)
             Dim DownloadLink As String = arr(1)
             SWVersion = Reflection.Assembly.GetExecutingAssembly().GetName().Version
-            Dim PCVersion As Version = Version.Parse(VersionBlaBlubb)
-            Dim SWVersionString As String = SWVersion.ToString
+            Dim PublishedVersion As Version = Version.Parse(PublishedVersionText)
             ' When the local build is newer than the published one, neither branch runs and no
             ' message is shown.
-            If SWVersion < PCVersion Then
+            If SWVersion < PublishedVersion Then
                 If (MessageBox.Show("Do you want to download the new version?", "New ARVIGO configuration Software available!", MessageBoxButtons.YesNo) = DialogResult.Yes) Then
                     Dim DownloadUri As Uri = Nothing
                     ' Only absolute http or https links are passed to Process.Start. Any other
@@ -176,7 +175,7 @@ Partial Public Class Main
                         Process.Start(DownloadUri.AbsoluteUri)
                     End If
                 End If
-            ElseIf SWVersion = PCVersion Then
+            ElseIf SWVersion = PublishedVersion Then
                 MsgBox("ARVIGO configuration Software is up to date!", MsgBoxStyle.Information, "Software is up to date!")
             End If
         Catch ex As Exception
@@ -229,31 +228,28 @@ Partial Public Class Main
     End Sub
 
     Private Sub btnConvert_Click(sender As Object, e As EventArgs) Handles btnConvert.Click
-        Dim StringValue As Single = 0
-        Dim DoubleValue As Double = 0
+        Dim dBValue As Single = 0
+        Dim LevelValue As Double = 0
 
         ' Parsing cannot fail here only because Check_calc enables the button for complete,
         ' in-range input alone.
-        StringValue = Convert.ToSingle(mtbCalc.Text)
+        dBValue = Convert.ToSingle(mtbCalc.Text)
         ' Maps the level range -72 to +12 onto 0 to 65535. For example, 0 gives 65535*72/84 =
         ' 56172.857, which rounds to 56173. -72 gives 0 and +12 gives 65535.
-        DoubleValue = (((65535 * (StringValue + 72)) / 84))
+        LevelValue = (((65535 * (dBValue + 72)) / 84))
 
-        DoubleValue = Math.Round(DoubleValue, 0, MidpointRounding.AwayFromZero)
-        tbCalcResult.Text = DoubleValue.ToString
+        LevelValue = Math.Round(LevelValue, 0, MidpointRounding.AwayFromZero)
+        tbCalcResult.Text = LevelValue.ToString
 
     End Sub
 
     Private Sub Check_calc()
-        Dim BoundaryValue As Single = 0
-
         ' An incomplete mask keeps the button disabled, so btnConvert_Click never parses partial
         ' text.
         If mtbCalc.MaskCompleted = True Then
             If (Convert.ToSingle(mtbCalc.Text)) <= 12 And (Convert.ToInt32(mtbCalc.Text)) >= -72 Then
 
                 btnConvert.Enabled = True
-                BoundaryValue = Convert.ToSingle(mtbCalc.Text)
             Else
                 ' Clearing the text raises TextChanged again. The cleared mask is incomplete, so
                 ' that second pass also disables the button.
@@ -274,61 +270,60 @@ Partial Public Class Main
 
     Private Sub TimerGetSettings_Tick(sender As Object, e As EventArgs) Handles TimerGetSettings.Tick
         Dim SettingText As String
-        Dim IndexStr As Integer
-        Dim mtb_calc As MaskedTextBox
-        Dim cbx_calc As CheckBox
-        Dim cutout As String
+        Dim ColonIndex As Integer
+        Dim mtb As MaskedTextBox
+        Dim cbx As CheckBox
+        Dim HeartbeatFlag As String
 
         ' Stopped first so that each Start loads the settings exactly once.
         TimerGetSettings.Stop()
-        Dim NewSettings() As String = Settings
         ' Settings(1) to (16) fill mtbF1 to mtbF16 and (17) to (32) fill mtbmaxF1 to mtbmaxF16.
         ' (33) to (37) fill mtbB1 to mtbB5, (38) to (42) fill mtbL1 to mtbL5, and (43) holds the
         ' heartbeat.
         For i = 1 To 16
-            mtb_calc = gbFader.Controls("mtbF" & i)
+            mtb = gbFader.Controls("mtbF" & i)
             ' InStr is 1-based, so used as a 0-based Substring start it points just past the
             ' colon. For "x:0123", InStr gives 2 and Substring(2, 4) gives "0123". A value shorter
             ' than 4 characters after the colon throws.
-            IndexStr = InStr(Settings(i), ":", CompareMethod.Binary)
-            SettingText = (Settings(i).Substring(IndexStr, 4))
-            AppendMaskedTextBoxes(mtb_calc, SettingText)
+            ColonIndex = InStr(Settings(i), ":", CompareMethod.Binary)
+            SettingText = (Settings(i).Substring(ColonIndex, 4))
+            AppendMaskedTextBoxes(mtb, SettingText)
         Next
         For i = 17 To 32
             ' Subtraction binds tighter than &, so i = 17 builds "mtbmaxF1".
-            mtb_calc = gbFader.Controls("mtbmaxF" & i - 16)
-            IndexStr = InStr(Settings(i), ":", CompareMethod.Binary)
+            mtb = gbFader.Controls("mtbmaxF" & i - 16)
+            ColonIndex = InStr(Settings(i), ":", CompareMethod.Binary)
             ' The maximum fields take 5 characters after the colon, the others take 4.
-            SettingText = (Settings(i).Substring(IndexStr, 5))
-            AppendMaskedTextBoxes(mtb_calc, SettingText)
+            SettingText = (Settings(i).Substring(ColonIndex, 5))
+            AppendMaskedTextBoxes(mtb, SettingText)
         Next
         For i = 33 To 37
-            mtb_calc = gbFader.Controls("mtbB" & i - 32)
-            IndexStr = InStr(Settings(i), ":", CompareMethod.Binary)
-            SettingText = (Settings(i).Substring(IndexStr, 4))
-            AppendMaskedTextBoxes(mtb_calc, SettingText)
+            mtb = gbFader.Controls("mtbB" & i - 32)
+            ColonIndex = InStr(Settings(i), ":", CompareMethod.Binary)
+            SettingText = (Settings(i).Substring(ColonIndex, 4))
+            AppendMaskedTextBoxes(mtb, SettingText)
         Next
         For i = 38 To 42
-            mtb_calc = gbFader.Controls("mtbL" & i - 37)
-            IndexStr = InStr(Settings(i), ":", CompareMethod.Binary)
-            SettingText = (Settings(i).Substring(IndexStr, 4))
-            AppendMaskedTextBoxes(mtb_calc, SettingText)
+            mtb = gbFader.Controls("mtbL" & i - 37)
+            ColonIndex = InStr(Settings(i), ":", CompareMethod.Binary)
+            SettingText = (Settings(i).Substring(ColonIndex, 4))
+            AppendMaskedTextBoxes(mtb, SettingText)
         Next
 
-        cbx_calc = gbFader.Controls("cbxHeartbeat")
+        cbx = gbFader.Controls("cbxHeartbeat")
         ' The character at index 1 is the on/off flag. Values other than "1" or "0" leave the
         ' checkbox unchanged.
-        cutout = Settings(43).Substring(1, 1)
-        Select Case cutout
+        HeartbeatFlag = Settings(43).Substring(1, 1)
+        Select Case HeartbeatFlag
             Case "1"
-                AppendCheckBoxes(cbx_calc, True)
+                AppendCheckBoxes(cbx, True)
             Case "0"
-                AppendCheckBoxes(cbx_calc, False)
+                AppendCheckBoxes(cbx, False)
         End Select
-        mtb_calc = gbFader.Controls("mtbHB")
-        IndexStr = InStr(Settings(43), ":", CompareMethod.Binary)
-        SettingText = (Settings(43).Substring(IndexStr, 4))
-        AppendMaskedTextBoxes(mtb_calc, SettingText)
+        mtb = gbFader.Controls("mtbHB")
+        ColonIndex = InStr(Settings(43), ":", CompareMethod.Binary)
+        SettingText = (Settings(43).Substring(ColonIndex, 4))
+        AppendMaskedTextBoxes(mtb, SettingText)
 
         ' Input state is reset before the colour request goes out.
         TCPInput = ""

@@ -116,11 +116,11 @@ Partial Public Class Main
                 TCPInput = TCPInput & Answer
                 Alltogether = TCPInput.EndsWith("]")
                 If Alltogether Then
-                    Settings = TCPInput.TrimEnd(CChar("]")).Split(CChar(";"))
+                    Settings = TCPInput.TrimEnd("]"c).Split(";"c)
                 End If
             Case "GetColor"
                 ' The answer is "-0" and the on colour, ";", "-1" and the off colour.
-                Dim Colors() As String = Answer.Split(CChar(";"))
+                Dim Colors() As String = Answer.Split(";"c)
                 cbButtonOn.SelectedIndex = Array.IndexOf(ButtonColorCodes, Colors(0).Substring(2))
                 cbButtonOff.SelectedIndex = Array.IndexOf(ButtonColorCodes, Colors(1).Substring(2))
         End Select
